@@ -1,0 +1,71 @@
+Partial Class frmCompendiumMain
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents DefaultLookAndFeel1 As DevExpress.LookAndFeel.DefaultLookAndFeel
+    Friend WithEvents StyleController1 As DevExpress.XtraEditors.StyleController
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents DetailsGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents DataAccessLayerBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents m_CompendiumDS As Global.CompendiumDS
+    Friend WithEvents DecisionsListBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ApplicationMenu1 As DevExpress.XtraBars.Ribbon.ApplicationMenu
+
+    Friend WithEvents CardView1 As DevExpress.XtraGrid.Views.Card.CardView
+    Friend WithEvents colID_CompendiumEntry As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colLanguage As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colYear As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colEntryType As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTitle As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNaturalNumber As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDescription As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colExternalResources As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKeywords As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSH As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSummaryScope As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSpecies As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colFishingGears As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colVesselSize As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colID_EntryType As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colID_Relateddecisions As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNotes As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colGSA_Affected As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents LayoutView1 As DevExpress.XtraGrid.Views.Layout.LayoutView
+    Friend WithEvents BandedGridColumn1 As DevExpress.XtraGrid.Columns.LayoutViewColumn
+    Friend WithEvents BandedGridColumn2 As DevExpress.XtraGrid.Columns.LayoutViewColumn
+    Friend WithEvents BandedGridColumn3 As DevExpress.XtraGrid.Columns.LayoutViewColumn
+    Friend WithEvents BandedGridColumn4 As DevExpress.XtraGrid.Columns.LayoutViewColumn
+    Friend WithEvents BandedGridColumn5 As DevExpress.XtraGrid.Columns.LayoutViewColumn
+    Friend WithEvents BandedGridColumn6 As DevExpress.XtraGrid.Columns.LayoutViewColumn
+    Friend WithEvents BandedGridColumn7 As DevExpress.XtraGrid.Columns.LayoutViewColumn
+    Friend WithEvents BandedGridColumn8 As DevExpress.XtraGrid.Columns.LayoutViewColumn
+    Friend WithEvents BandedGridColumn9 As DevExpress.XtraGrid.Columns.LayoutViewColumn
+    Friend WithEvents BandedGridColumn10 As DevExpress.XtraGrid.Columns.LayoutViewColumn
+    Friend WithEvents BandedGridColumn11 As DevExpress.XtraGrid.Columns.LayoutViewColumn
+    Friend WithEvents BandedGridColumn12 As DevExpress.XtraGrid.Columns.LayoutViewColumn
+    Friend WithEvents BandedGridColumn13 As DevExpress.XtraGrid.Columns.LayoutViewColumn
+    Friend WithEvents BandedGridColumn14 As DevExpress.XtraGrid.Columns.LayoutViewColumn
+    Friend WithEvents BandedGridColumn15 As DevExpress.XtraGrid.Columns.LayoutViewColumn
+    Friend WithEvents BandedGridColumn16 As DevExpress.XtraGrid.Columns.LayoutViewColumn
+    Friend WithEvents BandedGridColumn17 As DevExpress.XtraGrid.Columns.LayoutViewColumn
+    Friend WithEvents BandedGridColumn18 As DevExpress.XtraGrid.Columns.LayoutViewColumn
+    Friend WithEvents EmptySpaceItem1 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents LayoutControlGroup2 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents SplitContainerControl2 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents SearchTabControl As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents SimpleSearchTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GridDecisionsList As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colID_CompendiumEntry1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colYear1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents LayoutControl1 As DevExpress.XtraLayout.LayoutControl
+    Friend WithEvents LayoutControlGroup1 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents RepositoryItemMemoEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+
+End Class
