@@ -387,12 +387,12 @@ Partial Public Class CompendiumDS
         Me.tableTblCriteriaYears = New TblCriteriaYearsDataTable
         MyBase.Tables.Add(Me.tableTblCriteriaYears)
         Dim fkc As Global.System.Data.ForeignKeyConstraint
-        fkc = New Global.System.Data.ForeignKeyConstraint("JalbeTiaDeadlines", New Global.System.Data.DataColumn() {Me.tableJalbeTia.ID_CompendiumEntryColumn, Me.tableJalbeTia.LanguageColumn}, New Global.System.Data.DataColumn() {Me.tableDeadlines.LanguageColumn, Me.tableDeadlines.ID_CompendiumEntryColumn})
+        fkc = New Global.System.Data.ForeignKeyConstraint("JalbeTiaDeadlines", New Global.System.Data.DataColumn() {Me.tableJalbeTia.ID_CompendiumEntryColumn, Me.tableJalbeTia.LanguageColumn}, New Global.System.Data.DataColumn() {Me.tableDeadlines.ID_CompendiumEntryColumn, Me.tableDeadlines.LanguageColumn})
         Me.tableDeadlines.Constraints.Add(fkc)
         fkc.AcceptRejectRule = Global.System.Data.AcceptRejectRule.Cascade
         fkc.DeleteRule = Global.System.Data.Rule.Cascade
         fkc.UpdateRule = Global.System.Data.Rule.Cascade
-        Me.relationJalbeTiaDeadlines = New Global.System.Data.DataRelation("JalbeTiaDeadlines", New Global.System.Data.DataColumn() {Me.tableJalbeTia.ID_CompendiumEntryColumn, Me.tableJalbeTia.LanguageColumn}, New Global.System.Data.DataColumn() {Me.tableDeadlines.LanguageColumn, Me.tableDeadlines.ID_CompendiumEntryColumn}, false)
+        Me.relationJalbeTiaDeadlines = New Global.System.Data.DataRelation("JalbeTiaDeadlines", New Global.System.Data.DataColumn() {Me.tableJalbeTia.ID_CompendiumEntryColumn, Me.tableJalbeTia.LanguageColumn}, New Global.System.Data.DataColumn() {Me.tableDeadlines.ID_CompendiumEntryColumn, Me.tableDeadlines.LanguageColumn}, false)
         Me.Relations.Add(Me.relationJalbeTiaDeadlines)
         Me.relationJalbeTia_Ref_ItemCategories = New Global.System.Data.DataRelation("JalbeTia_Ref_ItemCategories", New Global.System.Data.DataColumn() {Me.tableRef_ItemCategories.Id_ItemCategoryColumn}, New Global.System.Data.DataColumn() {Me.tableJalbeTia.EntryTypeColumn}, false)
         Me.Relations.Add(Me.relationJalbeTia_Ref_ItemCategories)
