@@ -306,7 +306,7 @@ Partial Public Class frmCompendiumMain
     ''' "50% O'Neil" becomes "50[%] O''Neil".
     ''' </summary>
     Private Function EscapeLikeValue(ByVal Condition As String) As String
-        Dim sb As New Text.StringBuilder(Condition.Length)
+        Dim sb As New System.Text.StringBuilder(Condition.Length)
         For i As Integer = 0 To Condition.Length - 1
             Dim c As [Char] = Condition(i)
             Select Case c
@@ -328,13 +328,13 @@ Partial Public Class frmCompendiumMain
 
     ''' <summary>
     ''' "eng" maps to en-GB and "fre" to fr-FR; any other value falls back to en-GB. Resources come
-    ''' from Form1's resource set and are applied only to the form's direct child controls, by
+    ''' from frmCompendiumMain's resource set and are applied only to the form's direct child controls, by
     ''' control name.
     ''' </summary>
     Private Sub ChangeLanguage(ByVal lang As String)
 
         For Each c As Control In Me.Controls
-            Dim resources As New ComponentModel.ComponentResourceManager(GetType(Form1))
+            Dim resources As New ComponentModel.ComponentResourceManager(GetType(frmCompendiumMain))
             Dim lang_code As String = "en-GB"
             If lang = "eng" Then
                 lang_code = "en-GB"

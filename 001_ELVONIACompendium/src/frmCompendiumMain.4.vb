@@ -259,6 +259,43 @@ Partial Public Class frmCompendiumMain
         End With
     End Sub
 
+    Private Sub RepositoryItemPopupContainerEdit1_QueryPopUp(ByVal sender As Object, ByVal e As CancelEventArgs) Handles RepositoryItemPopupContainerEdit1.QueryPopUp
+        gridItemsList.DataSource = ListItemsTable(DirectCast(DetailsGrid.FocusedView, LayoutView), e)
+    End Sub
+
+    Private Sub RepositoryItemPopupContainerEdit2_QueryPopUp(ByVal sender As Object, ByVal e As CancelEventArgs) Handles RepositoryItemPopupContainerEdit2.QueryPopUp
+        DataAccessLayerBindingSource2.Filter = RelatedDecisionsFilter(DirectCast(DetailsGrid.FocusedView, LayoutView), e)
+    End Sub
+
+    ''' <summary>
+    ''' The items of the focused field's value, a list separated by ";", as a one-column table. A field
+    ''' without items cancels the popup.
+    ''' </summary>
+    Friend Shared Function ListItemsTable(ByVal view As LayoutView, ByVal e As CancelEventArgs) As DataTable
+        Dim items As New DataTable
+        items.Columns.Add("Item")
+        For Each item As String In SplitList(view.GetFocusedRowCellValue(view.FocusedColumn))
+            items.Rows.Add(item)
+        Next
+        e.Cancel = items.Rows.Count = 0
+        Return items
+    End Function
+
+    ''' <summary>
+    ''' A row filter that keeps the decisions the focused decision lists as related. A decision without
+    ''' related decisions cancels the popup.
+    ''' </summary>
+    Friend Shared Function RelatedDecisionsFilter(ByVal view As LayoutView, ByVal e As CancelEventArgs) As String
+        Dim ids As String() = SplitList(view.GetFocusedRowCellValue("ListID_Relateddecisions"))
+        e.Cancel = ids.Length = 0
+        Return String.Format("ID_CompendiumEntry IN ('{0}')", String.Join("','", ids.Select(Function(id) id.Replace("'", "''"))))
+    End Function
+
+    Private Shared Function SplitList(ByVal value As Object) As String()
+        If value Is Nothing OrElse value Is DBNull.Value Then Return New String() {}
+        Return (From item In CStr(value).Split(";"c) Where item.Trim.Length > 0 Select item.Trim).ToArray()
+    End Function
+
     Private Sub btnResetFields_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnResetFields.Click
         ResetFields()
     End Sub

@@ -134,6 +134,14 @@ Partial Public Class PopupRelatedDecision
         End If
     End Sub
 
+    Private Sub RepositoryItemPopupContainerEdit1_QueryPopUp(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles RepositoryItemPopupContainerEdit1.QueryPopUp
+        gridItemsList.DataSource = frmCompendiumMain.ListItemsTable(CType(PopupDetailsGrid.FocusedView, DevExpress.XtraGrid.Views.Layout.LayoutView), e)
+    End Sub
+
+    Private Sub RepositoryItemPopupContainerEdit2_QueryPopUp(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles RepositoryItemPopupContainerEdit2.QueryPopUp
+        m_RelatedDecisionsView.RowFilter = frmCompendiumMain.RelatedDecisionsFilter(CType(PopupDetailsGrid.FocusedView, DevExpress.XtraGrid.Views.Layout.LayoutView), e)
+    End Sub
+
     Private Sub PopupDecisionsListBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles PopupDecisionsListBindingSource.ListChanged
 
     End Sub

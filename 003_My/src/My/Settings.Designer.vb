@@ -45,16 +45,13 @@ Namespace My
             End Get
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("eng")> _
-        Public Property Language() As String
+        Public ReadOnly Property Language() As String
             Get
                 Return CType(Me("Language"), String)
             End Get
-            Set(ByVal value As String)
-                Me("Language") = value
-            End Set
         End Property
     End Class
 End Namespace
