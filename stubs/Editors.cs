@@ -87,6 +87,7 @@ namespace DevExpress.XtraEditors
     public class PopupContainerControl : Panel, ISupportInitialize
     {
         ToolStripDropDown _drop;
+        static ToolStripDropDown _shown;
         public PopupContainerControl() { Visible = false; }
         public new BorderStyles BorderStyle { get; set; }
         internal void ShowAt(Control anchor, Point at)
@@ -97,6 +98,9 @@ namespace DevExpress.XtraEditors
                 _drop = new ToolStripDropDown { Padding = Padding.Empty };
                 _drop.Items.Add(host);
             }
+            if (_shown != null && _shown != _drop) _shown.Close();
+            _shown = _drop;
+            Location = Point.Empty;
             Visible = true;
             _drop.Show(anchor, at);
         }
@@ -144,7 +148,7 @@ namespace DevExpress.XtraEditors
         public event EventHandler<ChangingEventArgs> EditValueChanging;
 
         internal void Attach(RepositoryItem p) { _p = p; Sync(); }
-        internal bool ReadOnlyNow => _p.ReadOnly || Locked;
+        internal bool ReadOnlyNow => _p.ReadOnly || Locked || (_p as RepositoryItemButtonEdit)?.TextEditStyle > TextEditStyles.Standard;
         protected bool Busy => _busy;
         public void BeginInit() { }
         public void EndInit() => Sync();
@@ -223,13 +227,6 @@ namespace DevExpress.XtraEditors
             for (int i = _btns.Count - 1; i >= 0; i--) { x -= _btns[i].Width; _btns[i].SetBounds(x, 0, _btns[i].Width, ClientSize.Height); }
             Box.SetBounds(0, 0, Math.Max(x, 0), ClientSize.Height);
         }
-
-        internal void Popup(PopupContainerControl pc)
-        {
-            var a = new CancelEventArgs();
-            if (this is PopupBaseEdit pe) pe.OnQueryPopUp(a);
-            if (!a.Cancel && pc != null) pc.ShowAt(Anchor ?? this, Anchor == null ? new Point(0, Height) : AnchorAt);
-        }
     }
 
     public class TextEdit : BaseEdit
@@ -269,7 +266,11 @@ namespace DevExpress.XtraEditors
         internal override Control NewBox() => new CheckBox { AutoCheck = false };
         internal override RepositoryItem NewItem() => new RepositoryItemCheckEdit();
         public new RepositoryItemCheckEdit Properties => (RepositoryItemCheckEdit)base.Properties;
-        public bool Checked => EditValue is bool b ? b : EditValue is string s && bool.TryParse(s, out var r) && r;
+        public bool Checked
+        {
+            get => EditValue is bool b ? b : EditValue is string s && bool.TryParse(s, out var r) && r;
+            set { if (value != Checked) Act(null); }
+        }
         internal override void ShowValue() { ((CheckBox)Box).Checked = Checked; Box.Text = Properties.Caption; }
         internal override void Act(EditorButton b)
         {
@@ -284,6 +285,7 @@ namespace DevExpress.XtraEditors
         internal override RepositoryItem NewItem() => new RepositoryItemButtonEdit();
         public new RepositoryItemButtonEdit Properties => (RepositoryItemButtonEdit)base.Properties;
         public event EventHandler<ButtonPressedEventArgs> ButtonClick;
+        public void PerformClick(EditorButton button) => Act(button);
         internal override void Act(EditorButton b)
         {
             var a = new ButtonPressedEventArgs(b ?? (Properties.Buttons.Count > 0 ? Properties.Buttons[0] : new EditorButton()));
@@ -305,7 +307,13 @@ namespace DevExpress.XtraEditors
         public PopupContainerEdit() { Box.MouseUp += (s, e) => { if (ReadOnlyNow) ShowPopup(); }; }
         internal override RepositoryItem NewItem() => new RepositoryItemPopupContainerEdit();
         public new RepositoryItemPopupContainerEdit Properties => (RepositoryItemPopupContainerEdit)base.Properties;
-        public override void ShowPopup() { Activate(); Popup(Properties.PopupControl); }
+        public override void ShowPopup()
+        {
+            Activate();
+            var a = new CancelEventArgs();
+            OnQueryPopUp(a);
+            if (!a.Cancel) Properties.PopupControl?.ShowAt(Anchor ?? this, Anchor == null ? new Point(0, Height) : AnchorAt);
+        }
     }
 
     /// <summary>Drop-down list of Properties.DataSource rows; EditValue is the chosen row's ValueMember.</summary>

@@ -93,7 +93,12 @@ namespace DevExpress.XtraGrid
             foreach (var v in Views.ToList()) v.OnDataSourceChanged();
         }
 
-        void OnList(object s, ListChangedEventArgs e) { foreach (var v in Views) v.OnListChanged(e); }
+        void OnList(object s, ListChangedEventArgs e)
+        {
+            foreach (var v in Views) v.OnListChanged(e);
+            // Mono raises no CurrentItemChanged when a filter empties the list, as .NET does.
+            if (e.ListChangedType == ListChangedType.Reset && Src.Count == 0) Src.ResetCurrentItem();
+        }
         void OnCurrent(object s, EventArgs e) { foreach (var v in Views) v.OnCurrent(); }
 
         public void BeginInit() => _init = true;
@@ -355,10 +360,10 @@ namespace DevExpress.XtraGrid.Views.Grid
             G.CellClick += (s, e) => Cell(e, true);
             G.CurrentCellChanged += (s, e) => { if (G.CurrentCell != null) FocusedColumn = Col(G.CurrentCell.ColumnIndex); };
             G.CellEnter += (s, e) => { if (G.ContainsFocus) Col(e.ColumnIndex)?.ColumnEdit?.OnEnter(Col(e.ColumnIndex).ColumnEdit); };
-            G.CellBeginEdit += (s, e) => CustomRowCellEdit?.Invoke(this, new CustomRowCellEditEventArgs(e.RowIndex, Col(e.ColumnIndex), Col(e.ColumnIndex).ColumnEdit));
+            G.CellBeginEdit += (s, e) => CustomRowCellEdit?.Invoke(this, new CustomRowCellEditEventArgs(e.RowIndex, Col(e.ColumnIndex), Col(e.ColumnIndex)?.ColumnEdit));
             G.CellValidating += (s, e) => Validate(e);
-            G.CellEndEdit += (s, e) => { var ri = Col(e.ColumnIndex).ColumnEdit; ri?.OnValidating(ri, new CancelEventArgs()); ri?.OnLeave(ri); };
-            G.CellValueChanged += (s, e) => { if (e.ColumnIndex >= 0) { var ri = Col(e.ColumnIndex).ColumnEdit; ri?.OnEditValueChanged(ri); } };
+            G.CellEndEdit += (s, e) => { var ri = Col(e.ColumnIndex)?.ColumnEdit; ri?.OnValidating(ri, new CancelEventArgs()); ri?.OnLeave(ri); };
+            G.CellValueChanged += (s, e) => { var ri = Col(e.ColumnIndex)?.ColumnEdit; ri?.OnEditValueChanged(ri); };
             G.SelectionChanged += (s, e) => SelectionChanged?.Invoke(this, new SelectionChangedEventArgs(CollectionChangeAction.Refresh, FocusedRowHandle));
             OnBound();
             var ui = new Panel();

@@ -39,7 +39,8 @@ namespace DevExpress.XtraLayout
         public string CustomizationFormText;
         public Point Location { get; set; }
         public Size Size { get; set; }
-        public Size MinSize, MaxSize, TextSize;
+        public Size MinSize, MaxSize;
+        public Size TextSize { get; set; }
         public SizeConstraintsType SizeConstraintsType;
         public int TextToControlDistance;
         public TextAlignModeItem TextAlignMode;

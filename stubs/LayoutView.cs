@@ -56,9 +56,9 @@ namespace DevExpress.XtraGrid.Views.Layout
         Label _pos;
         Button _prevBtn, _nextBtn;
         bool _pending;
-        readonly List<Row> _rows = new List<Row>();
+        readonly List<Line> _rows = new List<Line>();
 
-        class Row { public Control Ctl; public Label Cap; public int H; public List<Row> Kids; }
+        class Line { public Control Ctl; public Label Cap; public int H; public List<Line> Kids; }
 
         public LayoutView() { Columns = new LayoutViewColumnCollection { View = this }; }
         public LayoutViewColumnCollection Columns { get; }
@@ -141,9 +141,9 @@ namespace DevExpress.XtraGrid.Views.Layout
             Arrange();
         }
 
-        List<Row> Build(IEnumerable<BaseLayoutItem> items, Control host, int h, LayoutViewCardDifferences diff, HashSet<GridColumn> used)
+        List<Line> Build(IEnumerable<BaseLayoutItem> items, Control host, int h, LayoutViewCardDifferences diff, HashSet<GridColumn> used)
         {
-            var rows = new List<Row>();
+            var rows = new List<Line>();
             foreach (var it in items.OrderBy(i => i.Location.Y).ThenBy(i => i.Location.X).ToList())
             {
                 if (it is LayoutViewField f)
@@ -152,7 +152,7 @@ namespace DevExpress.XtraGrid.Views.Layout
                     if (col == null || !used.Add(col) || HiddenItems.Contains(f) || !diff.Shows(f.Name)) continue;
                     var ed = Editor(col, h);
                     bool memo = ed is MemoEdit;
-                    var r = new Row { Ctl = ed, H = memo ? Math.Min(Math.Max(f.Size.Height - 6, 22), 120) : 22 };
+                    var r = new Line { Ctl = ed, H = memo ? Math.Min(Math.Max(f.Size.Height - 6, 22), 120) : 22 };
                     if (memo) ed.Height = r.H;
                     if (f.TextVisible && col.OptionsColumn.ShowCaption)
                         r.Cap = new Label { Text = (f.Text ?? col.Caption) + ":", AutoEllipsis = true, Font = new Font(host.Font, FontStyle.Bold) };
@@ -166,7 +166,7 @@ namespace DevExpress.XtraGrid.Views.Layout
                     var kids = Build(g.Items, box, h, diff, used);
                     if (kids.Count == 0) { box.Dispose(); continue; }
                     host.Controls.Add(box);
-                    rows.Add(new Row { Ctl = box, Kids = kids });
+                    rows.Add(new Line { Ctl = box, Kids = kids });
                 }
             }
             return rows;
@@ -179,7 +179,7 @@ namespace DevExpress.XtraGrid.Views.Layout
             Place(_rows, o.X + 4, o.Y + 4, _card.ClientSize.Width - 8 - (_card.VerticalScroll.Visible ? 0 : SystemInformation.VerticalScrollBarWidth));
         }
 
-        static int Place(List<Row> rows, int x, int y, int w)
+        static int Place(List<Line> rows, int x, int y, int w)
         {
             foreach (var r in rows)
             {

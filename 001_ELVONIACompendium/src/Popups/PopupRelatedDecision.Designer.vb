@@ -518,8 +518,8 @@ Partial Class PopupRelatedDecision
         'PopupContainerControl2
         '
         Me.PopupContainerControl2.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.[Default]
-        Me.PopupContainerControl2.Controls.Add(Me.lblSupersededWarning)
         Me.PopupContainerControl2.Controls.Add(Me.gridRelatedDecisions)
+        Me.PopupContainerControl2.Controls.Add(Me.lblSupersededWarning)
         Me.PopupContainerControl2.Location = New System.Drawing.Point(543, 381)
         Me.PopupContainerControl2.Name = "PopupContainerControl2"
         Me.PopupContainerControl2.Padding = New System.Windows.Forms.Padding(10)
