@@ -167,7 +167,7 @@ namespace DevExpress.XtraReports.UI
             var sheets = new FlowLayoutPanel { Dock = DockStyle.Fill, AutoScroll = true, FlowDirection = FlowDirection.TopDown, WrapContents = false, BackColor = Color.Gray };
             foreach (var lines in r.Render())
             {
-                var sheet = new Panel { Size = new Size(r.Pt(r.PageWidth) * 4 / 3, r.Pt(r.PageHeight) * 4 / 3), BackColor = Color.White, Margin = new Padding(12) };
+                var sheet = new Panel { Text = string.Join("\n", lines), Size = new Size(r.Pt(r.PageWidth) * 4 / 3, r.Pt(r.PageHeight) * 4 / 3), BackColor = Color.White, Margin = new Padding(12) };
                 sheet.Paint += (s, e) =>
                 {
                     for (int i = 0; i < lines.Count; i++)
