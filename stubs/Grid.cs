@@ -363,6 +363,23 @@ namespace DevExpress.XtraGrid.Views.Grid
             G.CellBeginEdit += (s, e) => CustomRowCellEdit?.Invoke(this, new CustomRowCellEditEventArgs(e.RowIndex, Col(e.ColumnIndex), Col(e.ColumnIndex)?.ColumnEdit));
             G.CellValidating += (s, e) => Validate(e);
             G.CellEndEdit += (s, e) => { var ri = Col(e.ColumnIndex)?.ColumnEdit; ri?.OnValidating(ri, new CancelEventArgs()); ri?.OnLeave(ri); };
+            // Mono's grid shows no column errors of a row; its combo cell shows a look-up's value, not its text,
+            // preselects the first item and stores the chosen text.
+            G.CellFormatting += (s, e) =>
+            {
+                var f = G.Columns[e.ColumnIndex].DataPropertyName;
+                if (f != "" && e.RowIndex >= 0 && G.Rows[e.RowIndex].DataBoundItem is IDataErrorInfo i) G[e.ColumnIndex, e.RowIndex].ErrorText = i[f];
+                var x = (Col(e.ColumnIndex)?.ColumnEdit as RepositoryItemLookUpEditBase)?.Entries().FirstOrDefault(n => DataUtil.Same(n.Value, e.Value));
+                if (x != null) { e.Value = x.Text; e.FormattingApplied = true; }
+            };
+            G.EditingControlShowing += (s, e) => { if (e.Control is ComboBox cb && G.CurrentCell.Value is DBNull) cb.SelectedIndex = -1; };
+            G.CellValueChanged += (s, e) =>
+            {
+                if (e.RowIndex < 0 || !(Col(e.ColumnIndex)?.ColumnEdit is RepositoryItemLookUpEditBase lu)) return;
+                var c = G[e.ColumnIndex, e.RowIndex];
+                var v = Equals(c.Value, "") ? DBNull.Value : lu.Entries().FirstOrDefault(n => Equals(n.Text, c.Value))?.Value;
+                if (v != null && !Equals(v, c.Value)) c.Value = v;
+            };
             G.CellValueChanged += (s, e) => { var ri = Col(e.ColumnIndex)?.ColumnEdit; ri?.OnEditValueChanged(ri); };
             G.SelectionChanged += (s, e) => SelectionChanged?.Invoke(this, new SelectionChangedEventArgs(CollectionChangeAction.Refresh, FocusedRowHandle));
             OnBound();
@@ -466,8 +483,11 @@ namespace DevExpress.XtraGrid.Views.Grid
         {
             var ri = Col(e.ColumnIndex)?.ColumnEdit;
             if (ri == null || !G.IsCurrentCellInEditMode || e.FormattedValue == null) return;
+            var m = (ri as RepositoryItemTextEdit)?.Mask;
+            // A RegEx mask keeps the cell in edit until its text matches.
+            e.Cancel = m?.MaskType == XtraEditors.Mask.MaskType.RegEx && !System.Text.RegularExpressions.Regex.IsMatch(e.FormattedValue.ToString(), "^(" + m.EditMask + ")?$");
             var old = G[e.ColumnIndex, e.RowIndex].FormattedValue;
-            if (DataUtil.Same(old, e.FormattedValue)) return;
+            if (e.Cancel || DataUtil.Same(old, e.FormattedValue)) return;
             var a = new ChangingEventArgs(old, e.FormattedValue);
             ri.OnEditValueChanging(ri, a);
             if (a.Cancel) G.CancelEdit();

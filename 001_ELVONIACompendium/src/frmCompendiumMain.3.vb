@@ -222,7 +222,7 @@ Partial Public Class frmCompendiumMain
             ' opened and searched.
             Using m_DV As New DataView(m_DAL.CompendiumDS.JalbeTia)
                 m_DV.RowFilter = strDataViewFilter
-                Dim DocumentsToSearch As [Object]() = (From x In m_DV.Cast(Of Object)() Select x).Distinct().ToArray()
+                Dim DocumentsToSearch As [Object]() = (From x In m_DV.Cast(Of Object)() Select x("ID_CompendiumEntry")).Distinct().ToArray()
                 strIDsFound = SearchDecisionsFullText(DocumentsToSearch, WordsToFilter)
             End Using
 
@@ -302,8 +302,8 @@ Partial Public Class frmCompendiumMain
 
     ''' <summary>
     ''' Escapes text for a DataView LIKE pattern. [ ] % * are wrapped in brackets so they match
-    ''' themselves, and a single quote is doubled to stay inside the string literal. For example,
-    ''' "50% O'Neil" becomes "50[%] O''Neil".
+    ''' themselves; a single quote is left to the criteria's rendering, which doubles it. For example,
+    ''' "50% O'Neil" becomes "50[%] O'Neil".
     ''' </summary>
     Private Function EscapeLikeValue(ByVal Condition As String) As String
         Dim sb As New System.Text.StringBuilder(Condition.Length)
@@ -312,10 +312,6 @@ Partial Public Class frmCompendiumMain
             Select Case c
                 Case "["c, "]"c, "%"c, "*"c
                     sb.Append("[").Append(c).Append("]")
-                    Exit Select
-
-                Case "'"c
-                    sb.Append("''")
                     Exit Select
 
                 Case Else
