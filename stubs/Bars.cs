@@ -220,6 +220,12 @@ namespace DevExpress.XtraBars.Docking
             else if (!_open && _z >= 0) { Parent.Controls.SetChildIndex(this, _z); _z = -1; }
         }
 
+        protected override void Dispose(bool disposing)
+        {
+            if (disposing) _timer.Dispose();
+            base.Dispose(disposing);
+        }
+
         protected override void OnControlAdded(ControlEventArgs e)
         {
             base.OnControlAdded(e);
