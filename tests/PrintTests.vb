@@ -121,29 +121,19 @@ Public Class PrintTests
 
     <Fact>
     Public Sub FullTextOpensThePdfBesideTheProgramOrTellsItIsMissing()
-        Dim root = IO.Path.Combine(IO.Path.GetDirectoryName(Application.ExecutablePath), "Resources")
-        Dim made = Not IO.Directory.Exists(root)
-        Dim pdf = IO.Path.Combine(root, "PDF", "REC-ICCAT-ELVONIA_29_2005_3_A_.pdf")
-        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(pdf))
-        IO.File.WriteAllText(pdf, "%PDF-1.4")
-        Try
-            Using f = OpenMainWindow()
-                f.leYear.EditValue = 2005
-                f.btnPerformSearch.PerformClick()
-                Dim opened = Answering(Sub() OpenFullText(f.DetailsGrid), DialogResult.OK)
-                Assert.DoesNotContain(opened, Function(m) m.EndsWith("Cannot find the specified file"))
-                ClickCell(f.GridDecisionsList, 1, "ID_CompendiumEntry")
-                Assert.EndsWith("Cannot find the specified file", Answering(Sub() OpenFullText(f.DetailsGrid), DialogResult.OK).Single())
-            End Using
-            Using p As New Popups.PopupRelatedDecision(A, B, New DataAccessLayer)
-                p.Show()
-                Dim opened = Answering(Sub() OpenFullText(p), DialogResult.OK)
-                Assert.DoesNotContain(opened, Function(m) m.EndsWith("Cannot find the specified file"))
-            End Using
-        Finally
-            IO.File.Delete(pdf)
-            If made Then IO.Directory.Delete(root, True)
-        End Try
+        Using f = OpenMainWindow()
+            f.leYear.EditValue = 2005
+            f.btnPerformSearch.PerformClick()
+            Dim opened = Answering(Sub() OpenFullText(f.DetailsGrid), DialogResult.OK)
+            Assert.DoesNotContain(opened, Function(m) m.EndsWith("Cannot find the specified file"))
+            ClickCell(f.GridDecisionsList, 1, "ID_CompendiumEntry")
+            Assert.EndsWith("Cannot find the specified file", Answering(Sub() OpenFullText(f.DetailsGrid), DialogResult.OK).Single())
+        End Using
+        Using p As New Popups.PopupRelatedDecision(A, B, New DataAccessLayer)
+            p.Show()
+            Dim opened = Answering(Sub() OpenFullText(p), DialogResult.OK)
+            Assert.DoesNotContain(opened, Function(m) m.EndsWith("Cannot find the specified file"))
+        End Using
     End Sub
 
     <Fact>
