@@ -97,6 +97,8 @@ namespace DevExpress.XtraEditors
                 var host = new ToolStripControlHost(this) { AutoSize = false, Margin = Padding.Empty, Padding = Padding.Empty, Size = Size };
                 _drop = new ToolStripDropDown { Padding = Padding.Empty };
                 _drop.Items.Add(host);
+                var f = anchor.FindForm();
+                if (f != null) f.Disposed += (s, e) => _drop.Dispose();
             }
             if (_shown != null && _shown != _drop) _shown.Close();
             _shown = _drop;

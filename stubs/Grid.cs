@@ -97,7 +97,8 @@ namespace DevExpress.XtraGrid
         {
             foreach (var v in Views) v.OnListChanged(e);
             // Mono raises no CurrentItemChanged when a filter empties the list, as .NET does.
-            if (e.ListChangedType == ListChangedType.Reset && Src.Count == 0) Src.ResetCurrentItem();
+            if (e.ListChangedType == ListChangedType.Reset && Src.Count == 0)
+                typeof(BindingSource).GetMethod("OnCurrentItemChanged", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance).Invoke(Src, new object[] { EventArgs.Empty });
         }
         void OnCurrent(object s, EventArgs e) { foreach (var v in Views) v.OnCurrent(); }
 

@@ -67,3 +67,34 @@ Friend Module WindowDriver
         Return shown
     End Function
 End Module
+
+Friend Module DialogDriver
+    ''' <summary>
+    ''' Runs open, and when it opens a new modal form of type T, runs inspect on it and closes it. Fails when none opens.
+    ''' </summary>
+    Friend Sub WithDialog(Of T As Form)(ByVal open As Action, ByVal inspect As Action(Of T))
+        Dim before = Application.OpenForms.Cast(Of Form).ToList(), err As Exception = Nothing, seen As Form = Nothing
+        Using tm As New Timer With {.Interval = 100}
+            AddHandler tm.Tick, _
+                Sub()
+                    Dim d = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible AndAlso Not before.Contains(x))
+                    If d Is Nothing Then Return
+                    tm.Stop()
+                    seen = d
+                    Try
+                        Application.DoEvents()
+                        inspect(d)
+                    Catch ex As Exception
+                        err = ex
+                    Finally
+                        d.Close()
+                    End Try
+                End Sub
+            tm.Start()
+            open()
+        End Using
+        If seen Is Nothing Then Throw New InvalidOperationException("No " & GetType(T).Name & " opened")
+        seen.Dispose()
+        If err IsNot Nothing Then Throw err
+    End Sub
+End Module

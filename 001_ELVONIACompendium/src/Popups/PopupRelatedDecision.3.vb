@@ -136,6 +136,7 @@ Partial Public Class PopupRelatedDecision
 
     Private Sub RepositoryItemPopupContainerEdit1_QueryPopUp(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles RepositoryItemPopupContainerEdit1.QueryPopUp
         gridItemsList.DataSource = frmCompendiumMain.ListItemsTable(CType(PopupDetailsGrid.FocusedView, DevExpress.XtraGrid.Views.Layout.LayoutView), e)
+        GridView4.Columns(0).Caption = CType(PopupDetailsGrid.FocusedView, DevExpress.XtraGrid.Views.Layout.LayoutView).FocusedColumn.Caption
     End Sub
 
     Private Sub RepositoryItemPopupContainerEdit2_QueryPopUp(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles RepositoryItemPopupContainerEdit2.QueryPopUp

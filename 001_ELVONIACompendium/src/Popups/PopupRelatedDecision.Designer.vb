@@ -1137,7 +1137,7 @@ Partial Class PopupRelatedDecision
         '
         'BandedGridColumn17
         '
-        Me.BandedGridColumn17.ColumnEdit = Me.RepositoryItemCheckEdit1
+        Me.BandedGridColumn17.ColumnEdit = Me.RepositoryItemMemoEdit2
         Me.BandedGridColumn17.CustomizationCaption = "Notes"
         Me.BandedGridColumn17.FieldName = "Notes"
         Me.BandedGridColumn17.LayoutViewField = Me.Item17
