@@ -5,12 +5,6 @@ Public Class DetailsTests
         Return Enumerable.Range(0, v.RowCount).Select(Function(h) CStr(v.GetRowCellValue(h, field))).ToArray()
     End Function
 
-    Private Shared Function Search() As frmCompendiumMain
-        Dim f = OpenMainWindow()
-        f.btnPerformSearch.PerformClick()
-        Return f
-    End Function
-
     Private Shared Sub Drop(ByVal card As DevExpress.XtraGrid.GridControl, ByVal caption As String)
         DirectCast(CardEditor(card, caption), DevExpress.XtraEditors.PopupContainerEdit).ShowPopup()
     End Sub

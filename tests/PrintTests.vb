@@ -32,12 +32,6 @@ Public Class PrintTests
         Return DirectCast(f.DecisionsListBindingSource.List, DataView).Cast(Of DataRowView).Select(Function(r) CStr(r("ID_CompendiumEntry"))).ToArray()
     End Function
 
-    Private Shared Function Search() As frmCompendiumMain
-        Dim f = OpenMainWindow()
-        f.btnPerformSearch.PerformClick()
-        Return f
-    End Function
-
     Private Shared Function SavedTo(ByVal dialog As SaveFileDialog, ByVal item As Action) As String
         dialog.FileName = TempPdf()
         Dim boxes = Answering(item, DialogResult.No, True)

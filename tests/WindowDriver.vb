@@ -13,6 +13,15 @@ Friend Module WindowDriver
         Return f
     End Function
 
+    ''' <summary>
+    ''' Opens the main window and searches with every field empty, which lists every decision.
+    ''' </summary>
+    Friend Function Search() As frmCompendiumMain
+        Dim f = OpenMainWindow()
+        f.btnPerformSearch.PerformClick()
+        Return f
+    End Function
+
     Friend Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(AllControls(x)))
     End Function
