@@ -200,5 +200,13 @@ Public Class SearchTests
             Assert.True(Criteria(f).IsCurrentCellInEditMode)
             Assert.Equal(DBNull.Value, rule("FieldValue1"))
         End Using
+        ' A rule whose field cell was never entered carries no error and adds nothing to the filter.
+        Using f = AdvancedSearch()
+            ClickRuleButton(f, 0, "clnAddRule")
+            TypeRule(f, 1, "FieldName", "Year")
+            TypeRule(f, 1, "FieldValue1", "2005")
+            f.btnRunAdvancedSearch.PerformClick()
+            Assert.Equal({A3, B3}, Found(f))
+        End Using
     End Sub
 End Class

@@ -150,7 +150,7 @@ Partial Public Class frmCompendiumMain
             ' Rows carrying DataRow errors contribute nothing to the filter.
             If Not r.HasErrors Then
 
-                If Not String.IsNullOrEmpty(strField) OrElse Not strField Is DBNull.Value Then
+                If Not strField Is DBNull.Value AndAlso Not String.IsNullOrEmpty(strField) Then
 
                     If Not strField.Equals("[Decision Text]") Then
 
