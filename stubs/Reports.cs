@@ -148,11 +148,13 @@ namespace DevExpress.XtraReports.UI
             PdfWriter.Write(path, Render(), Pt(PageWidth), Pt(PageHeight), Pt(Margins.Left), Pt(Margins.Top), FontSize, Leading, ExportOptions.Pdf.DocumentOptions.Title ?? PrintingSystem.Document.Name);
     }
 
-    public class ReportPrintTool
+    public class ReportPrintTool : IDisposable
     {
         readonly XtraReport report;
         public ReportPrintTool(XtraReport report) { this.report = report; }
         public void ShowRibbonPreviewDialog() { using (var f = new PreviewForm(report)) f.ShowDialog(); }
+        // The preview form is released when it closes; the tool holds nothing else.
+        public void Dispose() { }
     }
 
     // Each page is a white sheet at 96 dpi with the rendered lines, as the PDF places them.

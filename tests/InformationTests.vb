@@ -2,7 +2,7 @@ Public Class InformationTests
 
     <Theory>
     <InlineData("btnCopyrightsAndTermsOfUse", "^Terms of use and disclaimer\|413\|Terms of use")>
-    <InlineData("btnDisclaimers", "^Terms of use and disclaimer\|200\|Disclaimer")>
+    <InlineData("btnDisclaimers", "^Disclaimer\|200\|Disclaimer")>
     <InlineData("btnCredits", "^Credits\|\d+\|Credits")>
     <InlineData("btnContact", "^Contact\|200\|ELVONIA Secretariat")>
     Public Sub InformationButtonOpensItsDialogWhichCloses(ByVal button As String, ByVal pattern As String)

@@ -520,6 +520,8 @@ Partial Public Class frmCompendiumMain
         Dim ReportDecision As New DecisionReport(m_DAL.CompendiumDS, strDoc)
         Dim printTool As New ReportPrintTool(ReportDecision)
         printTool.ShowRibbonPreviewDialog()
+        printTool.Dispose()
+        ReportDecision.Dispose()
 
     End Sub
 
@@ -534,6 +536,8 @@ Partial Public Class frmCompendiumMain
         Dim ReportDecision As New DecisionReport(m_DAL.CompendiumDS, String.Join(",", CType(lstDocuments.ToArray(GetType(String)), String())))
         Dim printTool As New ReportPrintTool(ReportDecision)
         printTool.ShowRibbonPreviewDialog()
+        printTool.Dispose()
+        ReportDecision.Dispose()
 
     End Sub
 

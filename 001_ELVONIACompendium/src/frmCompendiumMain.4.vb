@@ -37,6 +37,8 @@ Partial Public Class frmCompendiumMain
         Dim report As DecisionReport = New DecisionReport(m_DAL.CompendiumDS, String.Join(",", arr))
         Dim tool As ReportPrintTool = New ReportPrintTool(report)
         tool.ShowRibbonPreviewDialog()
+        tool.Dispose()
+        report.Dispose()
     End Sub
 
     Private Sub btnSaveDecisions_Click(ByVal sender As Object, _
@@ -196,6 +198,7 @@ Partial Public Class frmCompendiumMain
         focusedDecisionID = DirectCast(DecisionsListBindingSource.Current, DataRowView).Item("ID_CompendiumEntry")
         popup = New PopupRelatedDecision(focusedRowID, focusedDecisionID, m_DAL)
         popup.ShowDialog()
+        popup.Dispose()
 
     End Sub
 
@@ -577,7 +580,7 @@ Partial Public Class frmCompendiumMain
 
     Private Sub btnDisclaimers_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnDisclaimers.Click
         Me.m_RTFDialog.ResourceName = "Disclaimer"
-        Me.m_RTFDialog.Text = My.Resources.Resources1.TermsOfUseTitle
+        Me.m_RTFDialog.Text = btnDisclaimers.Text
         Me.m_RTFDialog.Height = 200
         Me.m_RTFDialog.ShowDialog()
 

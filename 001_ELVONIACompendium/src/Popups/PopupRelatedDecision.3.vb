@@ -45,6 +45,8 @@ Partial Public Class PopupRelatedDecision
         Dim report As New DecisionReport(m_DAL.CompendiumDS, filter)
         Dim printTool As New DevExpress.XtraReports.UI.ReportPrintTool(report)
         printTool.ShowRibbonPreviewDialog()
+        printTool.Dispose()
+        report.Dispose()
 
     End Sub
 
@@ -118,6 +120,7 @@ Partial Public Class PopupRelatedDecision
         Dim parentDecision As String = m_DecisionID
         Dim decisionToShowPopup As New PopupRelatedDecision(decisionToShow, parentDecision, m_DAL)
         decisionToShowPopup.ShowDialog()
+        decisionToShowPopup.Dispose()
     End Sub
 
     ''' <summary>
