@@ -1,8 +1,8 @@
 Partial Public Class CompendiumDS
     Inherits Global.System.Data.DataSet
     
-    Partial Public Class JalbeTiaDataTable
-        Inherits Global.System.Data.TypedTableBase(Of JalbeTiaRow)
+    Partial Public Class CompendiumEntriesDataTable
+        Inherits Global.System.Data.TypedTableBase(Of CompendiumEntriesRow)
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property listSHColumn() As Global.System.Data.DataColumn
@@ -83,23 +83,23 @@ Partial Public Class CompendiumDS
         End Property
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As JalbeTiaRow
+        Public Default ReadOnly Property Item(ByVal index As Integer) As CompendiumEntriesRow
             Get
-                Return CType(Me.Rows(index),JalbeTiaRow)
+                Return CType(Me.Rows(index),CompendiumEntriesRow)
             End Get
         End Property
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overloads Sub AddJalbeTiaRow(ByVal row As JalbeTiaRow)
+        Public Overloads Sub AddCompendiumEntriesRow(ByVal row As CompendiumEntriesRow)
             Me.Rows.Add(row)
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overloads Function AddJalbeTiaRow( _
+        Public Overloads Function AddCompendiumEntriesRow( _
                     ByVal ID_CompendiumEntry As String,  _
                     ByVal Language As String,  _
                     ByVal Year As Integer,  _
-                    ByVal parentRef_ItemCategoriesRowByJalbeTia_Ref_ItemCategories As Ref_ItemCategoriesRow,  _
+                    ByVal parentRef_ItemCategoriesRowByCompendiumEntries_Ref_ItemCategories As Ref_ItemCategoriesRow,  _
                     ByVal Title As String,  _
                     ByVal NaturalNumber As String,  _
                     ByVal Description As String,  _
@@ -123,32 +123,32 @@ Partial Public Class CompendiumDS
                     ByVal ListSpecies As String,  _
                     ByVal ListExternalResources As String,  _
                     ByVal ListSummaryScope As String,  _
-                    ByVal MarkedForPrinting As Boolean) As JalbeTiaRow
-            Dim rowJalbeTiaRow As JalbeTiaRow = CType(Me.NewRow,JalbeTiaRow)
+                    ByVal MarkedForPrinting As Boolean) As CompendiumEntriesRow
+            Dim rowCompendiumEntriesRow As CompendiumEntriesRow = CType(Me.NewRow,CompendiumEntriesRow)
             Dim columnValuesArray() As Object = New Object() {ID_CompendiumEntry, Language, Year, Nothing, Title, NaturalNumber, Description, ExternalResources, Keywords, SH, SummaryScope, Species, FishingGears, VesselSize, ID_EntryType, ID_Relateddecisions, Notes, GSA_Affected, listSH, ListGSA_Affected, ListID_Relateddecisions, ListVesselSize, ListFishingGears, ListKeywords, ListSpecies, ListExternalResources, ListSummaryScope, MarkedForPrinting}
-            If (Not (parentRef_ItemCategoriesRowByJalbeTia_Ref_ItemCategories) Is Nothing) Then
-                columnValuesArray(3) = parentRef_ItemCategoriesRowByJalbeTia_Ref_ItemCategories(0)
+            If (Not (parentRef_ItemCategoriesRowByCompendiumEntries_Ref_ItemCategories) Is Nothing) Then
+                columnValuesArray(3) = parentRef_ItemCategoriesRowByCompendiumEntries_Ref_ItemCategories(0)
             End If
-            rowJalbeTiaRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowJalbeTiaRow)
-            Return rowJalbeTiaRow
+            rowCompendiumEntriesRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowCompendiumEntriesRow)
+            Return rowCompendiumEntriesRow
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function FindByID_CompendiumEntryLanguage(ByVal ID_CompendiumEntry As String, ByVal Language As String) As JalbeTiaRow
-            Return CType(Me.Rows.Find(New Object() {ID_CompendiumEntry, Language}),JalbeTiaRow)
+        Public Function FindByID_CompendiumEntryLanguage(ByVal ID_CompendiumEntry As String, ByVal Language As String) As CompendiumEntriesRow
+            Return CType(Me.Rows.Find(New Object() {ID_CompendiumEntry, Language}),CompendiumEntriesRow)
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As JalbeTiaDataTable = CType(MyBase.Clone,JalbeTiaDataTable)
+            Dim cln As CompendiumEntriesDataTable = CType(MyBase.Clone,CompendiumEntriesDataTable)
             cln.InitVars
             Return cln
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New JalbeTiaDataTable()
+            Return New CompendiumEntriesDataTable()
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -270,54 +270,54 @@ Partial Public Class CompendiumDS
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function NewJalbeTiaRow() As JalbeTiaRow
-            Return CType(Me.NewRow,JalbeTiaRow)
+        Public Function NewCompendiumEntriesRow() As CompendiumEntriesRow
+            Return CType(Me.NewRow,CompendiumEntriesRow)
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New JalbeTiaRow(builder)
+            Return New CompendiumEntriesRow(builder)
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(JalbeTiaRow)
+            Return GetType(CompendiumEntriesRow)
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
-            If (Not (Me.JalbeTiaRowChangedEvent) Is Nothing) Then
-                RaiseEvent JalbeTiaRowChanged(Me, New JalbeTiaRowChangeEvent(CType(e.Row,JalbeTiaRow), e.Action))
+            If (Not (Me.CompendiumEntriesRowChangedEvent) Is Nothing) Then
+                RaiseEvent CompendiumEntriesRowChanged(Me, New CompendiumEntriesRowChangeEvent(CType(e.Row,CompendiumEntriesRow), e.Action))
             End If
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
-            If (Not (Me.JalbeTiaRowChangingEvent) Is Nothing) Then
-                RaiseEvent JalbeTiaRowChanging(Me, New JalbeTiaRowChangeEvent(CType(e.Row,JalbeTiaRow), e.Action))
+            If (Not (Me.CompendiumEntriesRowChangingEvent) Is Nothing) Then
+                RaiseEvent CompendiumEntriesRowChanging(Me, New CompendiumEntriesRowChangeEvent(CType(e.Row,CompendiumEntriesRow), e.Action))
             End If
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
-            If (Not (Me.JalbeTiaRowDeletedEvent) Is Nothing) Then
-                RaiseEvent JalbeTiaRowDeleted(Me, New JalbeTiaRowChangeEvent(CType(e.Row,JalbeTiaRow), e.Action))
+            If (Not (Me.CompendiumEntriesRowDeletedEvent) Is Nothing) Then
+                RaiseEvent CompendiumEntriesRowDeleted(Me, New CompendiumEntriesRowChangeEvent(CType(e.Row,CompendiumEntriesRow), e.Action))
             End If
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
-            If (Not (Me.JalbeTiaRowDeletingEvent) Is Nothing) Then
-                RaiseEvent JalbeTiaRowDeleting(Me, New JalbeTiaRowChangeEvent(CType(e.Row,JalbeTiaRow), e.Action))
+            If (Not (Me.CompendiumEntriesRowDeletingEvent) Is Nothing) Then
+                RaiseEvent CompendiumEntriesRowDeleting(Me, New CompendiumEntriesRowChangeEvent(CType(e.Row,CompendiumEntriesRow), e.Action))
             End If
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub RemoveJalbeTiaRow(ByVal row As JalbeTiaRow)
+        Public Sub RemoveCompendiumEntriesRow(ByVal row As CompendiumEntriesRow)
             Me.Rows.Remove(row)
         End Sub
 
@@ -343,7 +343,7 @@ Partial Public Class CompendiumDS
             type.Attributes.Add(attribute1)
             Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
             attribute2.Name = "tableTypeName"
-            attribute2.FixedValue = "JalbeTiaDataTable"
+            attribute2.FixedValue = "CompendiumEntriesDataTable"
             type.Attributes.Add(attribute2)
             type.Particle = sequence
             Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
@@ -386,18 +386,18 @@ Partial Public Class CompendiumDS
             Return type
         End Function
 
-        Private Sub JalbeTiaDataTable_ColumnChanging(ByVal sender As System.Object, ByVal e As System.Data.DataColumnChangeEventArgs) Handles Me.ColumnChanging
+        Private Sub CompendiumEntriesDataTable_ColumnChanging(ByVal sender As System.Object, ByVal e As System.Data.DataColumnChangeEventArgs) Handles Me.ColumnChanging
 
         End Sub
 
-        Private Sub JalbeTiaDataTable_JalbeTiaRowChanged(ByVal sender As System.Object, ByVal e As JalbeTiaRowChangeEvent) Handles Me.JalbeTiaRowChanged
+        Private Sub CompendiumEntriesDataTable_CompendiumEntriesRowChanged(ByVal sender As System.Object, ByVal e As CompendiumEntriesRowChangeEvent) Handles Me.CompendiumEntriesRowChanged
             If e.Action = DataRowAction.Add Then
                 ' assign compendium id from id_compendium
                 e.Row.NaturalNumber = e.Row.ID_CompendiumEntry.Substring(e.Row.ID_CompendiumEntry.LastIndexOf("-") + 1)
             End If
         End Sub
 
-        Private Sub JalbeTiaDataTable_JalbeTiaRowChanging(ByVal sender As System.Object, ByVal e As JalbeTiaRowChangeEvent) Handles Me.JalbeTiaRowChanging
+        Private Sub CompendiumEntriesDataTable_CompendiumEntriesRowChanging(ByVal sender As System.Object, ByVal e As CompendiumEntriesRowChangeEvent) Handles Me.CompendiumEntriesRowChanging
 
         End Sub
     End Class

@@ -1,301 +1,301 @@
 Partial Public Class CompendiumDS
     Inherits Global.System.Data.DataSet
     
-    Partial Public Class JalbeTiaRow
+    Partial Public Class CompendiumEntriesRow
         Inherits Global.System.Data.DataRow
         
-        Private tableJalbeTia As JalbeTiaDataTable
+        Private tableCompendiumEntries As CompendiumEntriesDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property MarkedForPrinting() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableJalbeTia.MarkedForPrintingColumn),Boolean)
+                    Return CType(Me(Me.tableCompendiumEntries.MarkedForPrintingColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'MarkedForPrinting' in table 'JalbeTia' is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MarkedForPrinting' in table 'CompendiumEntries' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableJalbeTia.MarkedForPrintingColumn) = value
+                Me(Me.tableCompendiumEntries.MarkedForPrintingColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property Ref_ItemCategoriesRow() As Ref_ItemCategoriesRow
             Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("JalbeTia_Ref_ItemCategories")),Ref_ItemCategoriesRow)
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("CompendiumEntries_Ref_ItemCategories")),Ref_ItemCategoriesRow)
             End Get
             Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("JalbeTia_Ref_ItemCategories"))
+                Me.SetParentRow(value, Me.Table.ParentRelations("CompendiumEntries_Ref_ItemCategories"))
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsYearNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.YearColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.YearColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetYearNull()
-            Me(Me.tableJalbeTia.YearColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.YearColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsEntryTypeNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.EntryTypeColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.EntryTypeColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetEntryTypeNull()
-            Me(Me.tableJalbeTia.EntryTypeColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.EntryTypeColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsTitleNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.TitleColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.TitleColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetTitleNull()
-            Me(Me.tableJalbeTia.TitleColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.TitleColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsNaturalNumberNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.NaturalNumberColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.NaturalNumberColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetNaturalNumberNull()
-            Me(Me.tableJalbeTia.NaturalNumberColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.NaturalNumberColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsDescriptionNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.DescriptionColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.DescriptionColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetDescriptionNull()
-            Me(Me.tableJalbeTia.DescriptionColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.DescriptionColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsExternalResourcesNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.ExternalResourcesColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.ExternalResourcesColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetExternalResourcesNull()
-            Me(Me.tableJalbeTia.ExternalResourcesColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.ExternalResourcesColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsKeywordsNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.KeywordsColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.KeywordsColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetKeywordsNull()
-            Me(Me.tableJalbeTia.KeywordsColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.KeywordsColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsSHNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.SHColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.SHColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetSHNull()
-            Me(Me.tableJalbeTia.SHColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.SHColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsSummaryScopeNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.SummaryScopeColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.SummaryScopeColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetSummaryScopeNull()
-            Me(Me.tableJalbeTia.SummaryScopeColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.SummaryScopeColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsSpeciesNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.SpeciesColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.SpeciesColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetSpeciesNull()
-            Me(Me.tableJalbeTia.SpeciesColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.SpeciesColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsFishingGearsNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.FishingGearsColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.FishingGearsColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetFishingGearsNull()
-            Me(Me.tableJalbeTia.FishingGearsColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.FishingGearsColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsVesselSizeNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.VesselSizeColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.VesselSizeColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetVesselSizeNull()
-            Me(Me.tableJalbeTia.VesselSizeColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.VesselSizeColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsID_EntryTypeNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.ID_EntryTypeColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.ID_EntryTypeColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetID_EntryTypeNull()
-            Me(Me.tableJalbeTia.ID_EntryTypeColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.ID_EntryTypeColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsID_RelateddecisionsNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.ID_RelateddecisionsColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.ID_RelateddecisionsColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetID_RelateddecisionsNull()
-            Me(Me.tableJalbeTia.ID_RelateddecisionsColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.ID_RelateddecisionsColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsNotesNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.NotesColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.NotesColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetNotesNull()
-            Me(Me.tableJalbeTia.NotesColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.NotesColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsGSA_AffectedNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.GSA_AffectedColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.GSA_AffectedColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetGSA_AffectedNull()
-            Me(Me.tableJalbeTia.GSA_AffectedColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.GSA_AffectedColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IslistSHNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.listSHColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.listSHColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetlistSHNull()
-            Me(Me.tableJalbeTia.listSHColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.listSHColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsListGSA_AffectedNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.ListGSA_AffectedColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.ListGSA_AffectedColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetListGSA_AffectedNull()
-            Me(Me.tableJalbeTia.ListGSA_AffectedColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.ListGSA_AffectedColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsListID_RelateddecisionsNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.ListID_RelateddecisionsColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.ListID_RelateddecisionsColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetListID_RelateddecisionsNull()
-            Me(Me.tableJalbeTia.ListID_RelateddecisionsColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.ListID_RelateddecisionsColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsListVesselSizeNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.ListVesselSizeColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.ListVesselSizeColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetListVesselSizeNull()
-            Me(Me.tableJalbeTia.ListVesselSizeColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.ListVesselSizeColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsListFishingGearsNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.ListFishingGearsColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.ListFishingGearsColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetListFishingGearsNull()
-            Me(Me.tableJalbeTia.ListFishingGearsColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.ListFishingGearsColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsListKeywordsNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.ListKeywordsColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.ListKeywordsColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetListKeywordsNull()
-            Me(Me.tableJalbeTia.ListKeywordsColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.ListKeywordsColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsListSpeciesNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.ListSpeciesColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.ListSpeciesColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetListSpeciesNull()
-            Me(Me.tableJalbeTia.ListSpeciesColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.ListSpeciesColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsListExternalResourcesNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.ListExternalResourcesColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.ListExternalResourcesColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetListExternalResourcesNull()
-            Me(Me.tableJalbeTia.ListExternalResourcesColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.ListExternalResourcesColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsListSummaryScopeNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.ListSummaryScopeColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.ListSummaryScopeColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetListSummaryScopeNull()
-            Me(Me.tableJalbeTia.ListSummaryScopeColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.ListSummaryScopeColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsMarkedForPrintingNull() As Boolean
-            Return Me.IsNull(Me.tableJalbeTia.MarkedForPrintingColumn)
+            Return Me.IsNull(Me.tableCompendiumEntries.MarkedForPrintingColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetMarkedForPrintingNull()
-            Me(Me.tableJalbeTia.MarkedForPrintingColumn) = Global.System.Convert.DBNull
+            Me(Me.tableCompendiumEntries.MarkedForPrintingColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function GetDeadlinesRows() As DeadlinesRow()
-            If (Me.Table.ChildRelations("JalbeTiaDeadlines") Is Nothing) Then
+            If (Me.Table.ChildRelations("CompendiumEntriesDeadlines") Is Nothing) Then
                 Return New DeadlinesRow(-1) {}
             Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("JalbeTiaDeadlines")),DeadlinesRow())
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("CompendiumEntriesDeadlines")),DeadlinesRow())
             End If
         End Function
     End Class
@@ -542,12 +542,12 @@ Partial Public Class CompendiumDS
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property JalbeTiaRowParent() As JalbeTiaRow
+        Public Property CompendiumEntriesRowParent() As CompendiumEntriesRow
             Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("JalbeTiaDeadlines")),JalbeTiaRow)
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("CompendiumEntriesDeadlines")),CompendiumEntriesRow)
             End Get
             Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("JalbeTiaDeadlines"))
+                Me.SetParentRow(value, Me.Table.ParentRelations("CompendiumEntriesDeadlines"))
             End Set
         End Property
         

@@ -372,11 +372,11 @@ Partial Public Class CompendiumDS
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function GetJalbeTiaRows() As JalbeTiaRow()
-            If (Me.Table.ChildRelations("JalbeTia_Ref_ItemCategories") Is Nothing) Then
-                Return New JalbeTiaRow(-1) {}
+        Public Function GetCompendiumEntriesRows() As CompendiumEntriesRow()
+            If (Me.Table.ChildRelations("CompendiumEntries_Ref_ItemCategories") Is Nothing) Then
+                Return New CompendiumEntriesRow(-1) {}
             Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("JalbeTia_Ref_ItemCategories")),JalbeTiaRow())
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("CompendiumEntries_Ref_ItemCategories")),CompendiumEntriesRow())
             End If
         End Function
     End Class

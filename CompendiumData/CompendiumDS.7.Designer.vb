@@ -4,7 +4,7 @@ Option Explicit On
 Partial Public Class CompendiumDS
     Inherits Global.System.Data.DataSet
     
-    Public Delegate Sub JalbeTiaRowChangeEventHandler(ByVal sender As Object, ByVal e As JalbeTiaRowChangeEvent)
+    Public Delegate Sub CompendiumEntriesRowChangeEventHandler(ByVal sender As Object, ByVal e As CompendiumEntriesRowChangeEvent)
     
     Public Delegate Sub Ref_GSARowChangeEventHandler(ByVal sender As Object, ByVal e As Ref_GSARowChangeEvent)
     
@@ -91,22 +91,22 @@ Partial Public Class CompendiumDS
     '''Row event argument class
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
-    Public Class JalbeTiaRowChangeEvent
+    Public Class CompendiumEntriesRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private eventRow As JalbeTiaRow
+        Private eventRow As CompendiumEntriesRow
         
         Private eventAction As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub New(ByVal row As JalbeTiaRow, ByVal action As Global.System.Data.DataRowAction)
+        Public Sub New(ByVal row As CompendiumEntriesRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
             Me.eventRow = row
             Me.eventAction = action
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property Row() As JalbeTiaRow
+        Public ReadOnly Property Row() As CompendiumEntriesRow
             Get
                 Return Me.eventRow
             End Get

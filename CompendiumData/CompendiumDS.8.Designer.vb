@@ -827,21 +827,21 @@ Partial Public Class CompendiumDS
         End Sub
     End Class
     
-    Partial Public Class JalbeTiaRow
+    Partial Public Class CompendiumEntriesRow
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me.tableJalbeTia = CType(Me.Table,JalbeTiaDataTable)
+            Me.tableCompendiumEntries = CType(Me.Table,CompendiumEntriesDataTable)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property ID_CompendiumEntry() As String
             Get
-                Return CType(Me(Me.tableJalbeTia.ID_CompendiumEntryColumn),String)
+                Return CType(Me(Me.tableCompendiumEntries.ID_CompendiumEntryColumn),String)
             End Get
             Set
-                Me(Me.tableJalbeTia.ID_CompendiumEntryColumn) = value
+                Me(Me.tableCompendiumEntries.ID_CompendiumEntryColumn) = value
             End Set
         End Property
         
@@ -849,13 +849,13 @@ Partial Public Class CompendiumDS
         Public Property NaturalNumber() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableJalbeTia.NaturalNumberColumn),String)
+                    Return CType(Me(Me.tableCompendiumEntries.NaturalNumberColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'NaturalNumber' in table 'JalbeTia' is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NaturalNumber' in table 'CompendiumEntries' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableJalbeTia.NaturalNumberColumn) = value
+                Me(Me.tableCompendiumEntries.NaturalNumberColumn) = value
             End Set
         End Property
     End Class

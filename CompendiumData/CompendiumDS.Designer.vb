@@ -14,7 +14,7 @@ Option Explicit On
 Partial Public Class CompendiumDS
     Inherits Global.System.Data.DataSet
     
-    Private tableJalbeTia As JalbeTiaDataTable
+    Private tableCompendiumEntries As CompendiumEntriesDataTable
     
     Private tableDeadlines As DeadlinesDataTable
     
@@ -32,9 +32,9 @@ Partial Public Class CompendiumDS
     
     Private tableTblCriteriaYears As TblCriteriaYearsDataTable
     
-    Private relationJalbeTiaDeadlines As Global.System.Data.DataRelation
+    Private relationCompendiumEntriesDeadlines As Global.System.Data.DataRelation
     
-    Private relationJalbeTia_Ref_ItemCategories As Global.System.Data.DataRelation
+    Private relationCompendiumEntries_Ref_ItemCategories As Global.System.Data.DataRelation
     
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
@@ -63,8 +63,8 @@ Partial Public Class CompendiumDS
         If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet
             ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
-            If (Not (ds.Tables("JalbeTia")) Is Nothing) Then
-                MyBase.Tables.Add(New JalbeTiaDataTable(ds.Tables("JalbeTia")))
+            If (Not (ds.Tables("CompendiumEntries")) Is Nothing) Then
+                MyBase.Tables.Add(New CompendiumEntriesDataTable(ds.Tables("CompendiumEntries")))
             End If
             If (Not (ds.Tables("Deadlines")) Is Nothing) Then
                 MyBase.Tables.Add(New DeadlinesDataTable(ds.Tables("Deadlines")))
@@ -110,9 +110,9 @@ Partial Public Class CompendiumDS
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property JalbeTia() As JalbeTiaDataTable
+    Public ReadOnly Property CompendiumEntries() As CompendiumEntriesDataTable
         Get
-            Return Me.tableJalbeTia
+            Return Me.tableCompendiumEntries
         End Get
     End Property
     
@@ -247,8 +247,8 @@ Partial Public Class CompendiumDS
             Me.Reset
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet
             ds.ReadXml(reader)
-            If (Not (ds.Tables("JalbeTia")) Is Nothing) Then
-                MyBase.Tables.Add(New JalbeTiaDataTable(ds.Tables("JalbeTia")))
+            If (Not (ds.Tables("CompendiumEntries")) Is Nothing) Then
+                MyBase.Tables.Add(New CompendiumEntriesDataTable(ds.Tables("CompendiumEntries")))
             End If
             If (Not (ds.Tables("Deadlines")) Is Nothing) Then
                 MyBase.Tables.Add(New DeadlinesDataTable(ds.Tables("Deadlines")))
@@ -303,10 +303,10 @@ Partial Public Class CompendiumDS
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Friend Overloads Sub InitVars(ByVal initTable As Boolean)
-        Me.tableJalbeTia = CType(MyBase.Tables("JalbeTia"),JalbeTiaDataTable)
+        Me.tableCompendiumEntries = CType(MyBase.Tables("CompendiumEntries"),CompendiumEntriesDataTable)
         If (initTable = true) Then
-            If (Not (Me.tableJalbeTia) Is Nothing) Then
-                Me.tableJalbeTia.InitVars
+            If (Not (Me.tableCompendiumEntries) Is Nothing) Then
+                Me.tableCompendiumEntries.InitVars
             End If
         End If
         Me.tableDeadlines = CType(MyBase.Tables("Deadlines"),DeadlinesDataTable)
@@ -357,8 +357,8 @@ Partial Public Class CompendiumDS
                 Me.tableTblCriteriaYears.InitVars
             End If
         End If
-        Me.relationJalbeTiaDeadlines = Me.Relations("JalbeTiaDeadlines")
-        Me.relationJalbeTia_Ref_ItemCategories = Me.Relations("JalbeTia_Ref_ItemCategories")
+        Me.relationCompendiumEntriesDeadlines = Me.Relations("CompendiumEntriesDeadlines")
+        Me.relationCompendiumEntries_Ref_ItemCategories = Me.Relations("CompendiumEntries_Ref_ItemCategories")
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -368,8 +368,8 @@ Partial Public Class CompendiumDS
         Me.Namespace = "http://tempuri.org/CompendiumDS.xsd"
         Me.EnforceConstraints = true
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
-        Me.tableJalbeTia = New JalbeTiaDataTable
-        MyBase.Tables.Add(Me.tableJalbeTia)
+        Me.tableCompendiumEntries = New CompendiumEntriesDataTable
+        MyBase.Tables.Add(Me.tableCompendiumEntries)
         Me.tableDeadlines = New DeadlinesDataTable
         MyBase.Tables.Add(Me.tableDeadlines)
         Me.tableRef_Gears = New Ref_GearsDataTable
@@ -387,19 +387,19 @@ Partial Public Class CompendiumDS
         Me.tableTblCriteriaYears = New TblCriteriaYearsDataTable
         MyBase.Tables.Add(Me.tableTblCriteriaYears)
         Dim fkc As Global.System.Data.ForeignKeyConstraint
-        fkc = New Global.System.Data.ForeignKeyConstraint("JalbeTiaDeadlines", New Global.System.Data.DataColumn() {Me.tableJalbeTia.ID_CompendiumEntryColumn, Me.tableJalbeTia.LanguageColumn}, New Global.System.Data.DataColumn() {Me.tableDeadlines.ID_CompendiumEntryColumn, Me.tableDeadlines.LanguageColumn})
+        fkc = New Global.System.Data.ForeignKeyConstraint("CompendiumEntriesDeadlines", New Global.System.Data.DataColumn() {Me.tableCompendiumEntries.ID_CompendiumEntryColumn, Me.tableCompendiumEntries.LanguageColumn}, New Global.System.Data.DataColumn() {Me.tableDeadlines.ID_CompendiumEntryColumn, Me.tableDeadlines.LanguageColumn})
         Me.tableDeadlines.Constraints.Add(fkc)
         fkc.AcceptRejectRule = Global.System.Data.AcceptRejectRule.Cascade
         fkc.DeleteRule = Global.System.Data.Rule.Cascade
         fkc.UpdateRule = Global.System.Data.Rule.Cascade
-        Me.relationJalbeTiaDeadlines = New Global.System.Data.DataRelation("JalbeTiaDeadlines", New Global.System.Data.DataColumn() {Me.tableJalbeTia.ID_CompendiumEntryColumn, Me.tableJalbeTia.LanguageColumn}, New Global.System.Data.DataColumn() {Me.tableDeadlines.ID_CompendiumEntryColumn, Me.tableDeadlines.LanguageColumn}, false)
-        Me.Relations.Add(Me.relationJalbeTiaDeadlines)
-        Me.relationJalbeTia_Ref_ItemCategories = New Global.System.Data.DataRelation("JalbeTia_Ref_ItemCategories", New Global.System.Data.DataColumn() {Me.tableRef_ItemCategories.Id_ItemCategoryColumn}, New Global.System.Data.DataColumn() {Me.tableJalbeTia.EntryTypeColumn}, false)
-        Me.Relations.Add(Me.relationJalbeTia_Ref_ItemCategories)
+        Me.relationCompendiumEntriesDeadlines = New Global.System.Data.DataRelation("CompendiumEntriesDeadlines", New Global.System.Data.DataColumn() {Me.tableCompendiumEntries.ID_CompendiumEntryColumn, Me.tableCompendiumEntries.LanguageColumn}, New Global.System.Data.DataColumn() {Me.tableDeadlines.ID_CompendiumEntryColumn, Me.tableDeadlines.LanguageColumn}, false)
+        Me.Relations.Add(Me.relationCompendiumEntriesDeadlines)
+        Me.relationCompendiumEntries_Ref_ItemCategories = New Global.System.Data.DataRelation("CompendiumEntries_Ref_ItemCategories", New Global.System.Data.DataColumn() {Me.tableRef_ItemCategories.Id_ItemCategoryColumn}, New Global.System.Data.DataColumn() {Me.tableCompendiumEntries.EntryTypeColumn}, false)
+        Me.Relations.Add(Me.relationCompendiumEntries_Ref_ItemCategories)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializeJalbeTia() As Boolean
+    Private Function ShouldSerializeCompendiumEntries() As Boolean
         Return false
     End Function
     
@@ -502,8 +502,8 @@ Partial Public Class CompendiumDS
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
      Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class JalbeTiaDataTable
-        Inherits Global.System.Data.TypedTableBase(Of JalbeTiaRow)
+    Partial Public Class CompendiumEntriesDataTable
+        Inherits Global.System.Data.TypedTableBase(Of CompendiumEntriesRow)
         
         Private columnID_CompendiumEntry As Global.System.Data.DataColumn
         
@@ -564,7 +564,7 @@ Partial Public Class CompendiumDS
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "JalbeTia"
+            Me.TableName = "CompendiumEntries"
             Me.BeginInit
             Me.InitClass
             Me.EndInit
@@ -719,13 +719,13 @@ Partial Public Class CompendiumDS
             End Get
         End Property
         
-        Public Event JalbeTiaRowChanging As JalbeTiaRowChangeEventHandler
+        Public Event CompendiumEntriesRowChanging As CompendiumEntriesRowChangeEventHandler
         
-        Public Event JalbeTiaRowChanged As JalbeTiaRowChangeEventHandler
+        Public Event CompendiumEntriesRowChanged As CompendiumEntriesRowChangeEventHandler
         
-        Public Event JalbeTiaRowDeleting As JalbeTiaRowChangeEventHandler
+        Public Event CompendiumEntriesRowDeleting As CompendiumEntriesRowChangeEventHandler
         
-        Public Event JalbeTiaRowDeleted As JalbeTiaRowChangeEventHandler
+        Public Event CompendiumEntriesRowDeleted As CompendiumEntriesRowChangeEventHandler
         
     End Class
     

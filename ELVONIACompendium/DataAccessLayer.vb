@@ -7,7 +7,7 @@ Public Class DataAccessLayer
 
     Public Sub New()
         m_CompendiumDS.ReadXml(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "Compendium.xml"))
-        For Each t As DataTable In New DataTable() {m_CompendiumDS.JalbeTia, m_CompendiumDS.Deadlines, m_CompendiumDS.TblCriteriaFields}
+        For Each t As DataTable In New DataTable() {m_CompendiumDS.CompendiumEntries, m_CompendiumDS.Deadlines, m_CompendiumDS.TblCriteriaFields}
             For Each r As DataRow In t.Select()
                 If Not My.Settings.Language.Equals(r("Language")) Then r.Delete()
             Next
@@ -32,7 +32,7 @@ Public Class DataAccessLayer
     ''' </summary>
     Public ReadOnly Property YearsAutoCompleteList() As Integer()
         Get
-            Return (From r In m_CompendiumDS.JalbeTia Where Not r.IsYearNull Select CInt(r("Year")) Distinct).OrderBy(Function(y) y).ToArray()
+            Return (From r In m_CompendiumDS.CompendiumEntries Where Not r.IsYearNull Select CInt(r("Year")) Distinct).OrderBy(Function(y) y).ToArray()
         End Get
     End Property
 End Class

@@ -22,7 +22,7 @@ Public Class DecisionReport
 
     Public Sub New(ByVal DS As CompendiumDS, ByVal IDs As String)
         InitializeComponent()
-        Dim view As New DataView(DS.JalbeTia)
+        Dim view As New DataView(DS.CompendiumEntries)
         view.RowFilter = If(String.IsNullOrEmpty(IDs), "false", "ID_CompendiumEntry IN (" & IDs & ") AND Language = '" & My.Settings.Language.Replace("'", "''") & "'")
         Me.DataSource = view
     End Sub

@@ -44,11 +44,11 @@ Partial Public Class frmCompendiumMain
         ' This source and DecisionsListBindingSource point at the same table but keep separate
         ' positions and filters.
         DataAccessLayerBindingSource2.DataSource = m_DAL.CompendiumDS
-        DataAccessLayerBindingSource2.DataMember = "JalbeTia"
+        DataAccessLayerBindingSource2.DataMember = "CompendiumEntries"
 
         ''Detail Tables
         DecisionsListBindingSource.DataSource = m_DAL.CompendiumDS
-        DecisionsListBindingSource.DataMember = "JalbeTia"
+        DecisionsListBindingSource.DataMember = "CompendiumEntries"
 
 
         ' The filter on this source is replaced whenever the selected decision changes, so it only

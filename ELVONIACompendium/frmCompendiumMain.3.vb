@@ -220,7 +220,7 @@ Partial Public Class frmCompendiumMain
             Dim strIDsFound As String
             ' The other criteria are applied first, so only documents that already pass them are
             ' opened and searched.
-            Using m_DV As New DataView(m_DAL.CompendiumDS.JalbeTia)
+            Using m_DV As New DataView(m_DAL.CompendiumDS.CompendiumEntries)
                 m_DV.RowFilter = strDataViewFilter
                 Dim DocumentsToSearch As [Object]() = (From x In m_DV.Cast(Of Object)() Select x("ID_CompendiumEntry")).Distinct().ToArray()
                 strIDsFound = SearchDecisionsFullText(DocumentsToSearch, WordsToFilter)
@@ -528,7 +528,7 @@ Partial Public Class frmCompendiumMain
     Private Sub itmPrintMarked_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPrintMarked.ItemClick
         ' Only rows marked for printing in the current interface language are printed. With none
         ' marked, the report receives an empty ID list.
-        Dim DecisionsView As DataRow() = m_DAL.CompendiumDS.JalbeTia.Select("MarkedForPrinting= 1 AND Language='" + My.Settings.Language + "'")
+        Dim DecisionsView As DataRow() = m_DAL.CompendiumDS.CompendiumEntries.Select("MarkedForPrinting= 1 AND Language='" + My.Settings.Language + "'")
         Dim lstDocuments As New ArrayList
         For i As Integer = 0 To DecisionsView.Length - 1
             lstDocuments.Add(String.Format("'{0}'", DecisionsView(i)("ID_CompendiumEntry")))

@@ -86,7 +86,7 @@ Partial Public Class frmCompendiumMain
         ' The marked-items entry is enabled only when at least one row in the current language is
         ' marked. Marks on rows in other languages do not count. This must use the same condition
         ' as btnSaveMarked_ItemClick.
-        itmPrintMarked.Enabled = m_DAL.CompendiumDS.JalbeTia.Compute("COUNT(ID_CompendiumEntry)", _
+        itmPrintMarked.Enabled = m_DAL.CompendiumDS.CompendiumEntries.Compute("COUNT(ID_CompendiumEntry)", _
                             "MarkedForPrinting=1 AND Language='" & My.Settings.Language & "'") > 0
 
     End Sub
@@ -153,7 +153,7 @@ Partial Public Class frmCompendiumMain
         End If
 
         ' Same condition as the popup check, so this list is empty only if the popup was bypassed.
-        rowsToExtract = m_DAL.CompendiumDS.JalbeTia.Select("MarkedForPrinting= 1 AND Language='" & My.Settings.Language & "'")
+        rowsToExtract = m_DAL.CompendiumDS.CompendiumEntries.Select("MarkedForPrinting= 1 AND Language='" & My.Settings.Language & "'")
 
         idList = New ArrayList
         For k As Integer = 0 To rowsToExtract.Length - 1
@@ -304,11 +304,11 @@ Partial Public Class frmCompendiumMain
     End Sub
 
     Private Sub ResetMarkedRecords()
-        Dim r As CompendiumDS.JalbeTiaRow
-        With m_DAL.CompendiumDS.JalbeTia
+        Dim r As CompendiumDS.CompendiumEntriesRow
+        With m_DAL.CompendiumDS.CompendiumEntries
             ' Clears marks on every row in every language, not just the visible results.
             For k As Integer = 0 To .Rows.Count - 1
-                r = DirectCast(.Rows(k), CompendiumDS.JalbeTiaRow)
+                r = DirectCast(.Rows(k), CompendiumDS.CompendiumEntriesRow)
                 r.MarkedForPrinting = False
             Next
         End With
@@ -556,7 +556,7 @@ Partial Public Class frmCompendiumMain
     End Sub
 
     Private Sub popupSave_Popup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles popupSave.Popup
-        Me.btnSaveMarked.Enabled = m_DAL.CompendiumDS.JalbeTia.Compute("COUNT(ID_CompendiumEntry)", _
+        Me.btnSaveMarked.Enabled = m_DAL.CompendiumDS.CompendiumEntries.Compute("COUNT(ID_CompendiumEntry)", _
                             "MarkedForPrinting=1 AND Language='" & My.Settings.Language & "'") > 0
     End Sub
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick

@@ -1,10 +1,10 @@
 Public Class CompendiumDSTests
 
-    Private Shared Function AddDecision(ByVal ds As CompendiumDS, ByVal id As String, ByVal lang As String) As CompendiumDS.JalbeTiaRow
-        Dim r = ds.JalbeTia.NewJalbeTiaRow()
+    Private Shared Function AddDecision(ByVal ds As CompendiumDS, ByVal id As String, ByVal lang As String) As CompendiumDS.CompendiumEntriesRow
+        Dim r = ds.CompendiumEntries.NewCompendiumEntriesRow()
         r.ID_CompendiumEntry = id
         r("Language") = lang
-        ds.JalbeTia.AddJalbeTiaRow(r)
+        ds.CompendiumEntries.AddCompendiumEntriesRow(r)
         Return r
     End Function
 
@@ -23,7 +23,7 @@ Public Class CompendiumDSTests
         AddDecision(ds, "RES-ELVONIA/15/1980/1", "eng")
         AddDecision(ds, "RES-ELVONIA/15/1980/1", "fre")
         Assert.Throws(Of ConstraintException)(Sub() AddDecision(ds, "RES-ELVONIA/15/1980/1", "eng"))
-        Assert.Equal("fre", ds.JalbeTia.FindByID_CompendiumEntryLanguage("RES-ELVONIA/15/1980/1", "fre")("Language"))
+        Assert.Equal("fre", ds.CompendiumEntries.FindByID_CompendiumEntryLanguage("RES-ELVONIA/15/1980/1", "fre")("Language"))
     End Sub
 
     <Fact>
@@ -38,7 +38,7 @@ Public Class CompendiumDSTests
         Dim eng = AddDecision(ds, "REC-CM-ELVONIA/13/1976/3", "eng")
         AddDecision(ds, "REC-CM-ELVONIA/13/1976/3", "fre")
         Dim d = AddDeadline(ds, "REC-CM-ELVONIA/13/1976/3", "eng")
-        Assert.Same(eng, d.JalbeTiaRowParent)
+        Assert.Same(eng, d.CompendiumEntriesRowParent)
         Assert.Equal(1, eng.GetDeadlinesRows().Length)
         Assert.Throws(Of InvalidConstraintException)(Sub() AddDeadline(ds, "REC-CM-ELVONIA/99/2099/9", "eng"))
     End Sub

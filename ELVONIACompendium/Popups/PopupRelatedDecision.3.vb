@@ -61,9 +61,9 @@ Partial Public Class PopupRelatedDecision
         ' Add any initialization after the InitializeComponent() call.
         m_DecisionID = DecisionID
         m_DAL = DataAccessLayer
-        ' The related-decisions grid reads the shared JalbeTia table through this view, so it
+        ' The related-decisions grid reads the shared CompendiumEntries table through this view, so it
         ' shows live rows.
-        m_RelatedDecisionsView = New DataView(m_DAL.CompendiumDS.JalbeTia)
+        m_RelatedDecisionsView = New DataView(m_DAL.CompendiumDS.CompendiumEntries)
         gridRelatedDecisions.DataSource = m_RelatedDecisionsView
         PopupGroupControl1.Text = String.Format("Decision {0} (related to {1})", DecisionID, ParentDecisionID)
 
@@ -76,8 +76,8 @@ Partial Public Class PopupRelatedDecision
         DeadlinesBindingSource.DataSource = m_DAL.CompendiumDS.Deadlines.Copy
         DeadlinesBindingSource.Filter = filter
 
-        DataAccessLayerBindingSource2.DataSource = m_DAL.CompendiumDS.JalbeTia
-        PopupDecisionsListBindingSource.DataSource = m_DAL.CompendiumDS.JalbeTia.Copy
+        DataAccessLayerBindingSource2.DataSource = m_DAL.CompendiumDS.CompendiumEntries
+        PopupDecisionsListBindingSource.DataSource = m_DAL.CompendiumDS.CompendiumEntries.Copy
         PopupDecisionsListBindingSource.Filter = filter
         ' Current is Nothing when no row matches both the ID and the language.
         Dim pos As Object = PopupDecisionsListBindingSource.Current

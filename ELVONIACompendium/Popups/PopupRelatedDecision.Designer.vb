@@ -450,7 +450,7 @@ Partial Class PopupRelatedDecision
         '
         'DataAccessLayerBindingSource2
         '
-        Me.DataAccessLayerBindingSource2.DataMember = "JalbeTia"
+        Me.DataAccessLayerBindingSource2.DataMember = "CompendiumEntries"
         '
         'DeadlinesBindingSource
         '
