@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class RibbovReportViewer
+Partial Class RibbonReportViewer
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
     'Form overrides dispose to clean up the component list.
@@ -77,7 +77,7 @@ Partial Class RibbovReportViewer
         Me.BarButtonItem1.Id = 1
         Me.BarButtonItem1.Name = "BarButtonItem1"
         '
-        'RibbovReportViewer
+        'RibbonReportViewer
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -85,10 +85,10 @@ Partial Class RibbovReportViewer
         Me.Controls.Add(Me.ClientPanel)
         Me.Controls.Add(Me.RibbonStatusBar)
         Me.Controls.Add(Me.RibbonControl)
-        Me.Name = "RibbovReportViewer"
+        Me.Name = "RibbonReportViewer"
         Me.Ribbon = Me.RibbonControl
         Me.StatusBar = Me.RibbonStatusBar
-        Me.Text = "RibbovReportViewer"
+        Me.Text = "RibbonReportViewer"
         CType(Me.RibbonControl, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ClientPanel, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

@@ -1,7 +1,7 @@
 ''' <summary>
 ''' This ribbon form has no behaviour beyond its designer layout.
 ''' </summary>
-Public Class RibbovReportViewer
+Public Class RibbonReportViewer
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New()
