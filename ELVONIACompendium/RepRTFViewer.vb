@@ -96,10 +96,6 @@ Public Class RepRTFViewer
         InitializeComponent()
         InitExportOptions(DocumentClean)
         ' Add any initialization after the InitializeComponent() call.
-        Dim re As New System.Resources.ResourceManager("SatelliteRes", GetType(ELVONIA.Common.DocRes).Assembly())
-        Dim res As New System.Resources.ResourceManager("", GetType(ELVONIA.Common.DocRes).Assembly())
-
-        Dim DocumentName As String = DocumentID
         ' When no RTF is found, the text set in InitializeComponent stays in the report.
         Dim RTFContent As Object = ELVONIA.Common.DocRes.GetRTFStream(DocumentClean)
         If RTFContent IsNot Nothing Then

@@ -213,7 +213,7 @@ Partial Public Class frmCompendiumMain
         If Me.DesignMode Then Exit Sub
         View = DirectCast(Me.DetailsGrid.FocusedView, DevExpress.XtraGrid.Views.Layout.LayoutView)
         If Not View.GetDataRow(e.RowHandle) Is Nothing Then
-            e.CardDifferences.AddItemDifference(DirectCast(View.Columns("Notes").LayoutViewField, BaseLayoutItem).Name, _
+            e.CardDifferences.AddItemDifference(View.Columns("Notes").LayoutViewField.Name, _
                                             DevExpress.XtraGrid.Views.Layout.LayoutItemDifferenceType.Visibility, _
                                             View.GetDataRow(e.RowHandle).Item("Notes") IsNot System.DBNull.Value)
         End If
@@ -234,11 +234,11 @@ Partial Public Class frmCompendiumMain
                 fldName = View.Columns(k).FieldName
                 ' Row handles are used as list indexes into DataAccessLayerBindingSource, so this
                 ' relies on the view keeping the binding source's row order.
-                e.CardDifferences.AddItemDifference(DirectCast(View.Columns(k).LayoutViewField, BaseLayoutItem).Name,
+                e.CardDifferences.AddItemDifference(View.Columns(k).LayoutViewField.Name,
                                         DevExpress.XtraGrid.Views.Layout.LayoutItemDifferenceType.Visibility,
                                         DirectCast(DataAccessLayerBindingSource.Item(e.RowHandle), DataRowView).Item(fldName) IsNot System.DBNull.Value)
             ElseIf View.Columns(k).Name = "colD_Month" Then
-                e.CardDifferences.AddItemDifference(DirectCast(View.Columns(k).LayoutViewField, BaseLayoutItem).Name,
+                e.CardDifferences.AddItemDifference(View.Columns(k).LayoutViewField.Name,
                                         DevExpress.XtraGrid.Views.Layout.LayoutItemDifferenceType.Visibility,
                                         DirectCast(DataAccessLayerBindingSource.Item(e.RowHandle), DataRowView).Item("D_Month") IsNot System.DBNull.Value)
             End If
@@ -503,7 +503,7 @@ Partial Public Class frmCompendiumMain
         ' and leaving any other page resets the advanced criteria. Both clear marks and hide
         ' results.
         If Not e.PrevPage Is Nothing Then
-            If CType(e.PrevPage, DevExpress.XtraTab.XtraTabPage).Name.Equals("SimpleSearchTabPage") Then
+            If e.PrevPage.Name.Equals("SimpleSearchTabPage") Then
                 ResetFields()
             Else
                 ResetAdvSearchFields()
@@ -564,7 +564,7 @@ Partial Public Class frmCompendiumMain
     End Sub
 
 
-    Private Sub SimpleButton1_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles btnCopyrightsAndTermsOfUse.Click
+    Private Sub btnCopyrightsAndTermsOfUse_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCopyrightsAndTermsOfUse.Click
         Me.m_RTFDialog.ResourceName = "TermsOfUse"
         Me.m_RTFDialog.Text = My.Resources.Resources1.TermsOfUseTitle
         Me.m_RTFDialog.Height = 413

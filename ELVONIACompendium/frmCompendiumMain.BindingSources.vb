@@ -68,8 +68,6 @@ Partial Public Class frmCompendiumMain
         DxErrorProvider1.BindToDataAndErrors(m_DAL.CompendiumDS, m_DAL.CompendiumDS.TblCriteriaFields.TableName)
 
 
-        Dim years() As Integer = m_DAL.YearsAutoCompleteList
-        Array.Reverse(years)
         ' All year lookups share TblCriteriaYears: they display itmYearDisplayText but store
         ' itmYear as the value.
         leYear.Properties.DataSource = m_DAL.CompendiumDS.TblCriteriaYears
@@ -110,7 +108,7 @@ Partial Public Class frmCompendiumMain
     ''' Fires on every list change, including filter changes, so the caption count stays in step
     ''' with the current filter.
     ''' </summary>
-    Private Sub DataAccessLayerBindingSource1_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles DecisionsListBindingSource.ListChanged
+    Private Sub DecisionsListBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles DecisionsListBindingSource.ListChanged
         If DecisionsListBindingSource.List IsNot Nothing Then
             GridDecisionsList.BackgroundImage = Nothing
             DetailsGrid.BackgroundImage = Nothing
@@ -121,7 +119,7 @@ Partial Public Class frmCompendiumMain
         End If
     End Sub
 
-    Private Sub DataAccessLayerBindingSource1_CurrentItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DecisionsListBindingSource.CurrentItemChanged
+    Private Sub DecisionsListBindingSource_CurrentItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DecisionsListBindingSource.CurrentItemChanged
         Dim current = DecisionsListBindingSource.Current
 
         ' Print and save need a current decision, so both are enabled only while Current is not

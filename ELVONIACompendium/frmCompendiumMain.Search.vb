@@ -108,13 +108,9 @@ Partial Public Class frmCompendiumMain
                 m_MemoEdit.Clear()
                 m_MemoEdit.Rtf = file.ToString
 
-                Dim blnFound As Boolean = True
-
                 For i = 0 To WordsToSearch.Length - 1
                     If m_MemoEdit.Find(WordsToSearch(i)) > -1 Then
                         strDocsFound.Add("'" + DocumentIDs(k) + "'")
-                    Else
-                        blnFound = False
                     End If
                 Next
             Next
@@ -161,19 +157,19 @@ Partial Public Class frmCompendiumMain
                         Dim optrType As BinaryOperatorType
 
                         If Not fieldValue1 Is DBNull.Value AndAlso Not String.IsNullOrEmpty(fieldValue1) Then
-                            optrType = CInt(IIf(strCriteriaOperator.Equals("%"), BinaryOperatorType.Like, BinaryOperatorType.Equal))
+                            optrType = IIf(strCriteriaOperator.Equals("%"), BinaryOperatorType.Like, BinaryOperatorType.Equal)
                             ' For example, Title with op "%" and value "tax" gives [Title] Like
                             ' '%tax%'.
                             oGroup.Add(New BinaryOperator(CStr(strField), IIf(strCriteriaOperator.Equals("%"), strCriteriaOperator, String.Empty) + fieldValue1 + IIf(strCriteriaOperator.Equals("%"), strCriteriaOperator, String.Empty), optrType))
                         End If
 
                         If Not fieldValue2 Is DBNull.Value AndAlso Not String.IsNullOrEmpty(fieldValue2) Then
-                            optrType = CInt(IIf(strCriteriaOperator.Equals("%"), BinaryOperatorType.Like, BinaryOperatorType.Equal))
+                            optrType = IIf(strCriteriaOperator.Equals("%"), BinaryOperatorType.Like, BinaryOperatorType.Equal)
                             oGroup.Add(New BinaryOperator(CStr(strField), IIf(strCriteriaOperator.Equals("%"), strCriteriaOperator, String.Empty) + fieldValue2 + IIf(strCriteriaOperator.Equals("%"), strCriteriaOperator, String.Empty), optrType))
                         End If
 
                         If Not fieldValue3 Is DBNull.Value AndAlso Not String.IsNullOrEmpty(fieldValue3) Then
-                            optrType = CInt(IIf(strCriteriaOperator.Equals("%"), BinaryOperatorType.Like, BinaryOperatorType.Equal))
+                            optrType = IIf(strCriteriaOperator.Equals("%"), BinaryOperatorType.Like, BinaryOperatorType.Equal)
                             oGroup.Add(New BinaryOperator(CStr(strField), IIf(strCriteriaOperator.Equals("%"), strCriteriaOperator, String.Empty) + fieldValue3 + IIf(strCriteriaOperator.Equals("%"), strCriteriaOperator, String.Empty), optrType))
                         End If
 
@@ -370,7 +366,7 @@ Partial Public Class frmCompendiumMain
         End If
     End Sub
 
-    Private Sub LookUpEdit2_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles leYear.KeyDown
+    Private Sub leYear_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles leYear.KeyDown
         If e.KeyCode = Keys.Back And leYear.SelectionLength > 0 Then
             leYear.Text = leYear.Text.Substring(0, leYear.SelectionStart + 1)
             SendKeys.Send("{DEL}")
@@ -378,10 +374,10 @@ Partial Public Class frmCompendiumMain
 
     End Sub
 
-    Private Sub LookUpEdit2_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles leYear.KeyPress
+    Private Sub leYear_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles leYear.KeyPress
     End Sub
 
-    Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPerformSearch.Click
+    Private Sub btnPerformSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPerformSearch.Click
 
         If GroupControl1.Visible = False Then
             GroupControl1.Visible = True
@@ -502,7 +498,7 @@ Partial Public Class frmCompendiumMain
 
     End Sub
 
-    Private Sub SimpleButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintDecision.Click
+    Private Sub btnPrintDecision_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintDecision.Click
 
         popupPrint.ShowPopup(MousePosition)
     End Sub

@@ -83,7 +83,6 @@ Partial Public Class PopupRelatedDecision
         Dim pos As Object = PopupDecisionsListBindingSource.Current
 
         If pos IsNot Nothing AndAlso TypeOf pos Is DataRowView Then
-            Dim currentDecision As String = DecisionID
             DeadlinesBindingSource.Filter = filter
             Dim hasDeadlines As Boolean = DeadlinesBindingSource.Count > 0
             TabbedControlGroup1.SelectedTabPageIndex = 0
@@ -117,8 +116,7 @@ Partial Public Class PopupRelatedDecision
     Private Sub RepositoryItemRelatedDecisionsLinkEdit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RepositoryItemRelatedDecisionsLinkEdit.Click
         ' in PopupRelatedDecision, when clicked on a decision related to another decision, shows details about this decision
         Dim decisionToShow As String = CType(CType(gridRelatedDecisions.FocusedView, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedDataRow.Item("ID_CompendiumEntry"), String)
-        Dim parentDecision As String = m_DecisionID
-        Dim decisionToShowPopup As New PopupRelatedDecision(decisionToShow, parentDecision, m_DAL)
+        Dim decisionToShowPopup As New PopupRelatedDecision(decisionToShow, m_DecisionID, m_DAL)
         decisionToShowPopup.ShowDialog()
         decisionToShowPopup.Dispose()
     End Sub
