@@ -67,7 +67,7 @@ Partial Public Class PopupRelatedDecision
     ''' Runs for each card. It hides every field whose value is DBNull on that card, while an empty
     ''' string still shows.
     ''' </summary>
-    Private Sub LayoutView2_CustomCardLayout(ByVal sender As Object, ByVal e As LayoutViewCustomCardLayoutEventArgs) Handles PopupLayoutView2.CustomCardLayout
+    Private Sub PopupLayoutView2_CustomCardLayout(ByVal sender As Object, ByVal e As LayoutViewCustomCardLayoutEventArgs) Handles PopupLayoutView2.CustomCardLayout
         ' The designer has no data rows, so per-card visibility is skipped there.
         If Me.DesignMode Then Return
 
